@@ -29,4 +29,28 @@ Public Class KiosTests
         Assert.NotNull(logo)
     End Sub
 
+    ' Mono looks a URL up as a program on PATH (mono/mono#19836), so a stand-in browser waits at the path that the presentation URL names.
+    <Fact>
+    Public Sub Button1OpensThePresentation()
+        Dim url = "https://docs.google.com/presentation/d/e/PRESENTATION_ID/pub?start=true&loop=true&delayms=5000"
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim ran = IO.Path.Combine(folder, "ran")
+        Dim browser = folder & "/" & url.Replace("//", "/")
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        RunShell(String.Format("mkdir -p '{0}' && printf '#!/bin/sh\ntouch {1}\n' > '{2}' && chmod +x '{2}'", IO.Path.GetDirectoryName(browser), ran, browser))
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & path)
+        Try
+            RunKiosk(Sub(form) CType(form.Controls.Find("Button1", False).Single(), Button).PerformClick())
+            Assert.True(Threading.SpinWait.SpinUntil(Function() IO.File.Exists(ran), 10000))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+            RunShell("rm -rf '" & folder & "'")
+        End Try
+    End Sub
+
+    ' Mono's System.IO drops the ':' of a folder named https:, so the shell makes and removes it.
+    Private Shared Sub RunShell(script As String)
+        Process.Start("/bin/sh", "-c """ & script & """").WaitForExit()
+    End Sub
+
 End Class
