@@ -29,7 +29,7 @@ Public Class KiosTests
         Assert.NotNull(logo)
     End Sub
 
-    ' Mono looks a URL up as a program on PATH (mono/mono#19836), so a stand-in browser waits at the path that the presentation URL names.
+    ' Button1 must lie on top where a click lands. Mono looks a URL up as a program on PATH (mono/mono#19836), so a stand-in browser waits at the path that the presentation URL names.
     <Fact>
     Public Sub Button1OpensThePresentation()
         Dim url = "https://docs.google.com/presentation/d/e/PRESENTATION_ID/pub?start=true&loop=true&delayms=5000"
@@ -39,8 +39,14 @@ Public Class KiosTests
         Dim path = Environment.GetEnvironmentVariable("PATH")
         RunShell(String.Format("mkdir -p '{0}' && printf '#!/bin/sh\ntouch {1}\n' > '{2}' && chmod +x '{2}'", IO.Path.GetDirectoryName(browser), ran, browser))
         Environment.SetEnvironmentVariable("PATH", folder & ":" & path)
+        Dim atButton1 As Control = Nothing
         Try
-            RunKiosk(Sub(form) CType(form.Controls.Find("Button1", False).Single(), Button).PerformClick())
+            RunKiosk(Sub(form)
+                         Dim button1 = CType(form.Controls.Find("Button1", False).Single(), Button)
+                         atButton1 = form.GetChildAtPoint(button1.Location)
+                         button1.PerformClick()
+                     End Sub)
+            Assert.Equal("Button1", atButton1.Name)
             Assert.True(Threading.SpinWait.SpinUntil(Function() IO.File.Exists(ran), 10000))
         Finally
             Environment.SetEnvironmentVariable("PATH", path)
